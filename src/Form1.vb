@@ -1,0 +1,47 @@
+Public Class Form1
+
+    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Status.Click
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Status.Text = "Status:Backing Up Appdata..."
+        Dim currentUserID As String = My.User.Name
+        Dim ComputerName As String = Net.Dns.GetHostName()
+        Dim slash As String = (ComputerName + "\")
+        Dim Domain As String = Environment.UserDomainName
+        ' Strips the "host\" prefix, then the domain name, leaving the account name used as the
+        ' profile folder; for example "PC01\jdoe" becomes "jdoe".
+        Dim User As String = Replace(currentUserID, slash, "")
+        Dim user1 As String = Replace(User, Domain, "")
+        MsgBox("Backup Started")
+        ' "Backup" resolves against the working directory; overwrite True replaces files from
+        ' earlier backups.
+        My.Computer.FileSystem.CopyDirectory("c:\users\" + user1 + "\appdata\roaming", "Backup", True)
+        MsgBox("Backup Complete")
+        Status.Text = "Status:Ready"
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim currentUserID As String = My.User.Name
+        Dim ComputerName As String = Net.Dns.GetHostName()
+        Dim slash As String = (ComputerName + "\")
+        Dim Domain As String = Environment.UserDomainName
+        Dim User As String = Replace(currentUserID, slash, "")
+        Dim user1 As String = Replace(User, Domain, "")
+        MsgBox("Restore Started, Please make sure all applications are closed")
+        Status.Text = "Status:Restoring Appdata..."
+        ' Runs only after the message box is dismissed, so users can close applications before
+        ' files are overwritten.
+        My.Computer.FileSystem.CopyDirectory("Backup", "c:\users\" + user1 + "\appdata\roaming", True)
+        MsgBox("Restore Complete, You now may open applications")
+        Status.Text = "Status:Ready"
+    End Sub
+
+
+
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        About.Show()
+    End Sub
+End Class
