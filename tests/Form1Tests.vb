@@ -14,6 +14,7 @@ Public Class Form1Tests
         Dim work As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(work)
         Directory.SetCurrentDirectory(work)
+        ' As the application model does at start, so that My.User.Name is the signed-in user.
         Thread.CurrentPrincipal = New WindowsPrincipal(WindowsIdentity.GetCurrent())
     End Sub
 
