@@ -10,14 +10,23 @@ Public Class Form1
         Dim ComputerName As String = Net.Dns.GetHostName()
         Dim slash As String = (ComputerName + "\")
         Dim Domain As String = Environment.UserDomainName
-        ' Strips the "host\" prefix, then the domain name, leaving the account name used as the
+        ' Strips the "host\" prefix, then the "domain\" prefix, leaving the account name used as the
         ' profile folder; for example "PC01\jdoe" becomes "jdoe".
         Dim User As String = Replace(currentUserID, slash, "")
-        Dim user1 As String = Replace(User, Domain, "")
+        Dim user1 As String = Replace(User, Domain + "\", "")
         MsgBox("Backup Started")
-        ' "Backup" resolves against the working directory; overwrite True replaces files from
-        ' earlier backups.
-        My.Computer.FileSystem.CopyDirectory("c:\users\" + user1 + "\appdata\roaming", "Backup", True)
+        ' "Backup" resolves against the working directory. The copy goes to "Backup.new" first and
+        ' is merged into "Backup" only once complete, so a failed copy leaves the earlier backup as
+        ' it was; overwrite True replaces files from earlier backups.
+        Try
+            My.Computer.FileSystem.CopyDirectory("c:\users\" + user1 + "\appdata\roaming", "Backup.new", True)
+        Catch ex As IO.IOException
+            If My.Computer.FileSystem.DirectoryExists("Backup.new") Then My.Computer.FileSystem.DeleteDirectory("Backup.new", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            MsgBox("Backup Failed: " + ex.Message)
+            Status.Text = "Status:Ready"
+            Return
+        End Try
+        My.Computer.FileSystem.MoveDirectory("Backup.new", "Backup", True)
         MsgBox("Backup Complete")
         Status.Text = "Status:Ready"
     End Sub
@@ -28,12 +37,18 @@ Public Class Form1
         Dim slash As String = (ComputerName + "\")
         Dim Domain As String = Environment.UserDomainName
         Dim User As String = Replace(currentUserID, slash, "")
-        Dim user1 As String = Replace(User, Domain, "")
+        Dim user1 As String = Replace(User, Domain + "\", "")
         MsgBox("Restore Started, Please make sure all applications are closed")
         Status.Text = "Status:Restoring Appdata..."
         ' Runs only after the message box is dismissed, so users can close applications before
         ' files are overwritten.
-        My.Computer.FileSystem.CopyDirectory("Backup", "c:\users\" + user1 + "\appdata\roaming", True)
+        Try
+            My.Computer.FileSystem.CopyDirectory("Backup", "c:\users\" + user1 + "\appdata\roaming", True)
+        Catch ex As IO.IOException
+            MsgBox("Restore Failed: " + ex.Message)
+            Status.Text = "Status:Ready"
+            Return
+        End Try
         MsgBox("Restore Complete, You now may open applications")
         Status.Text = "Status:Ready"
     End Sub

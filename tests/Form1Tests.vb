@@ -46,10 +46,23 @@ Public Class Form1Tests
         Assert.Equal("saved", System.IO.File.ReadAllText(Path.Combine("Backup", "app", "settings.ini")))
         Assert.Equal("Status:Ready", main.Status.Text)
         main.Dispose()
+        ' A file held open by an application fails the backup, and the earlier backup stays whole.
+        Write(Path.Combine(Roaming, "app", "settings.ini"), "changed since")
+        Write(Path.Combine(Roaming, "app", "store", "locked.db"), "in use")
+        Using New FileStream(Path.Combine(Roaming, "app", "store", "locked.db"), FileMode.Open, FileAccess.Read, FileShare.None)
+            main = Press(Function(f) f.Button2)
+        End Using
+        Assert.Equal("saved", System.IO.File.ReadAllText(Path.Combine("Backup", "app", "settings.ini")))
+        Assert.Equal("Status:Ready", main.Status.Text)
+        main.Dispose()
     End Sub
 
     <Fact>
     Public Sub RestoreReplacesChangedFilesFromBackup()
+        ' With no backup yet, Restore says it failed and comes back to Ready.
+        Dim main As Form1 = Press(Function(f) f.Button1)
+        Assert.Equal("Status:Ready", main.Status.Text)
+        main.Dispose()
         Write(Path.Combine("Backup", "app", "settings.ini"), "saved")
         Write(Path.Combine(Roaming, "app", "settings.ini"), "changed since")
         Press(Function(f) f.Button1).Dispose()
