@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Status.Click
+    Private Sub Status_Click(sender As Object, e As EventArgs) Handles Status.Click
 
     End Sub
 
