@@ -8,11 +8,10 @@ Public Class Form1
         Status.Text = "Status:Backing Up Appdata..."
         Dim currentUserID As String = My.User.Name
         Dim ComputerName As String = Net.Dns.GetHostName()
-        Dim slash As String = (ComputerName + "\")
         Dim Domain As String = Environment.UserDomainName
         ' Strips the "host\" prefix, then the "domain\" prefix, leaving the account name used as the
         ' profile folder; for example "PC01\jdoe" becomes "jdoe".
-        Dim User As String = Replace(currentUserID, slash, "")
+        Dim User As String = Replace(currentUserID, ComputerName + "\", "")
         Dim user1 As String = Replace(User, Domain + "\", "")
         MsgBox("Backup Started")
         ' "Backup" resolves against the working directory. The copy goes to "Backup.new" first and
@@ -34,9 +33,8 @@ Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim currentUserID As String = My.User.Name
         Dim ComputerName As String = Net.Dns.GetHostName()
-        Dim slash As String = (ComputerName + "\")
         Dim Domain As String = Environment.UserDomainName
-        Dim User As String = Replace(currentUserID, slash, "")
+        Dim User As String = Replace(currentUserID, ComputerName + "\", "")
         Dim user1 As String = Replace(User, Domain + "\", "")
         MsgBox("Restore Started, Please make sure all applications are closed")
         Status.Text = "Status:Restoring Appdata..."
