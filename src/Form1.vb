@@ -12,13 +12,13 @@ Public Class Form1
         ' Strips the "host\" prefix, then the "domain\" prefix, leaving the account name used as the
         ' profile folder; for example "PC01\jdoe" becomes "jdoe".
         Dim User As String = Replace(currentUserID, ComputerName + "\", "")
-        Dim user1 As String = Replace(User, Domain + "\", "")
+        Dim accountName As String = Replace(User, Domain + "\", "")
         MsgBox("Backup Started")
         ' "Backup" resolves against the working directory. The copy goes to "Backup.new" first and
         ' is merged into "Backup" only once complete, so a failed copy leaves the earlier backup as
         ' it was; overwrite True replaces files from earlier backups.
         Try
-            My.Computer.FileSystem.CopyDirectory("c:\users\" + user1 + "\appdata\roaming", "Backup.new", True)
+            My.Computer.FileSystem.CopyDirectory("c:\users\" + accountName + "\appdata\roaming", "Backup.new", True)
         Catch ex As IO.IOException
             If My.Computer.FileSystem.DirectoryExists("Backup.new") Then My.Computer.FileSystem.DeleteDirectory("Backup.new", FileIO.DeleteDirectoryOption.DeleteAllContents)
             MsgBox("Backup Failed: " + ex.Message)
@@ -35,13 +35,13 @@ Public Class Form1
         Dim ComputerName As String = Net.Dns.GetHostName()
         Dim Domain As String = Environment.UserDomainName
         Dim User As String = Replace(currentUserID, ComputerName + "\", "")
-        Dim user1 As String = Replace(User, Domain + "\", "")
+        Dim accountName As String = Replace(User, Domain + "\", "")
         MsgBox("Restore Started, Please make sure all applications are closed")
         Status.Text = "Status:Restoring Appdata..."
         ' Runs only after the message box is dismissed, so users can close applications before
         ' files are overwritten.
         Try
-            My.Computer.FileSystem.CopyDirectory("Backup", "c:\users\" + user1 + "\appdata\roaming", True)
+            My.Computer.FileSystem.CopyDirectory("Backup", "c:\users\" + accountName + "\appdata\roaming", True)
         Catch ex As IO.IOException
             MsgBox("Restore Failed: " + ex.Message)
             Status.Text = "Status:Ready"
